@@ -401,6 +401,8 @@ Public Class frmErrorCodeWizard
     End Sub
     Private Sub listOS_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles listOS.SelectedIndexChanged
 
+        ' Clearing a list with a selection raises this with no selection; that picks nothing.
+        If listOS.SelectedIndex = -1 Then Exit Sub
         OSisSet = True
         ' This button sits outside grpFailure, so it is the only radio button in its container and
         ' a click cannot uncheck it. Choosing from one of the three top lists is the way back to a
@@ -413,6 +415,7 @@ Public Class frmErrorCodeWizard
 
     Private Sub listFailMode_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles listFailMode.SelectedIndexChanged
 
+        If listFailMode.SelectedIndex = -1 Then Exit Sub
         FMisSet = True
         rReturnedUnused.Checked = False
         Call updateErrCode()
@@ -421,6 +424,7 @@ Public Class frmErrorCodeWizard
 
     Private Sub listServiceAction_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles listServiceAction.SelectedIndexChanged
 
+        If listServiceAction.SelectedIndex = -1 Then Exit Sub
         SAisSet = True
         rReturnedUnused.Checked = False
         Call updateErrCode()
@@ -431,7 +435,8 @@ Public Class frmErrorCodeWizard
         ' Each part is read only after its list has raised SelectedIndexChanged since the last
         ' reset; until then the part keeps its "*" placeholder. The table row is found by the
         ' list's SelectedIndex, so list order must match table row order. An index of -1 would
-        ' raise IndexOutOfRangeException.
+        ' raise IndexOutOfRangeException, so the handlers set no flag while their list has no
+        ' selection.
         If OSisSet Then strOS = arrOS(listOS.SelectedIndex, 1)
         If FMisSet Then strFM = arrFailMode(listFailMode.SelectedIndex, 1)
         If SAisSet Then strSA = arrServiceAction(listServiceAction.SelectedIndex, 1)
@@ -511,6 +516,7 @@ Public Class frmErrorCodeWizard
 
         ' From now on updateErrCode reads listFailure against the table of whichever category
         ' button is checked.
+        If listFailure.SelectedIndex = -1 Then Exit Sub
         DEVisSet = True
         Call updateErrCode()
 

@@ -61,6 +61,8 @@ Public Class FormTests
     <Fact>
     Public Sub CategoryChangeRefillsSymptomsAndClearsOnlyTheDevicePart()
         ComposeCRKD03()
+        ' What clearing the list raises when it holds a selection.
+        form.listFailure.SelectedIndex = -1
         form.rPower.Checked = True
         Assert.Equal(21, form.listFailure.Items.Count)
         Assert.Equal("110/220 V Switch Not Set Properly", form.listFailure.Items(0))
@@ -96,6 +98,7 @@ Public Class FormTests
     <Fact>
     Public Sub NewButtonAndMenuBringBackTheStartState()
         ComposeCRKD03()
+        form.listOS.SelectedIndex = -1
         form.btnNew.PerformClick()
         AssertStartState()
 
