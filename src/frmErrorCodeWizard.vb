@@ -500,13 +500,13 @@ Public Class frmErrorCodeWizard
     ''' count, so arrOS with 16 rows gives items 0 to 15. The list is cleared first so repeated
     ''' calls replace its items rather than append to them.
     ''' </summary>
-    Sub populateListBox(ByVal strArrayToUse As System.Array, ByVal strListbox As System.Windows.Forms.ListBox)
+    Sub populateListBox(ByVal arrToUse As System.Array, ByVal listToUse As System.Windows.Forms.ListBox)
 
         Dim I As Integer
 
-        strListbox.Items.Clear()
-        For I = 0 To strArrayToUse.GetLength(0) - 1
-            strListbox.Items.Add(strArrayToUse(I, 0))
+        listToUse.Items.Clear()
+        For I = 0 To arrToUse.GetLength(0) - 1
+            listToUse.Items.Add(arrToUse(I, 0))
         Next I
 
     End Sub
@@ -526,9 +526,9 @@ Public Class frmErrorCodeWizard
     ''' type, so it returns Object, which is converted to String when assigned to strDev. The list
     ''' must have a selection, because -1 is outside every table.
     ''' </summary>
-    Function getCodeFromList(ByVal strArrayToUse As Array, ByVal strListbox As ListBox)
+    Function getCodeFromList(ByVal arrToUse As Array, ByVal listToUse As ListBox)
 
-        Return strArrayToUse(strListbox.SelectedIndex, 1)
+        Return arrToUse(listToUse.SelectedIndex, 1)
 
     End Function
     ''' <summary>
