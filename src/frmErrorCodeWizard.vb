@@ -717,7 +717,7 @@ Public Class frmErrorCodeWizard
     ''' leave the box blank, since doReset clears it. Unchecking does nothing here, which is why
     ''' other handlers can set Checked to False without triggering a reset.
     ''' </summary>
-    Private Sub rReturnedUnused_Checked(ByVal sender As Object, ByVal e As System.EventArgs) Handles rReturnedUnused.CheckedChanged
+    Private Sub rReturnedUnused_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rReturnedUnused.CheckedChanged
         If rReturnedUnused.Checked Then
             doReset()
             updateErrCode()
