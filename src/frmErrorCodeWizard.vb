@@ -699,7 +699,6 @@ Public Class frmErrorCodeWizard
 
     Private Sub btnNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNew.Click
         Call doReset()
-        Call doReset()
         rReturnedUnused.Checked = False
     End Sub
 
